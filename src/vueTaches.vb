@@ -85,6 +85,7 @@ Public Class vueTaches
             ' Mettre à jour le statut si l'utilisateur clique sur "Accompli"
             If e.RowIndex >= 0 Then
                 DataGridView1.Rows(e.RowIndex).Cells("Statut").Value = "Réussi"
+                If e.RowIndex < ajoutDeTache.taches.Count Then ajoutDeTache.taches(e.RowIndex).Statut = "Réussi"
             End If
         End If
         ' Sauvegarde des modifications dans le fichier
