@@ -62,8 +62,11 @@ Public Class ajoutDeTache
         Dim heureDebut As Date = dateDuJour.AddHours(ctrl_heurDebut.Value.Hour).AddMinutes(ctrl_heurDebut.Value.Minute)
         Dim heureFin As Date = dateDuJour.AddHours(ctrl_heurFin.Value.Hour).AddMinutes(ctrl_heurFin.Value.Minute)
 
-        ' On appelle la fonction nous permettant de vérifier les plages déjà enregistrées 
-        If VerifierConflitPlageHoraire(heureDebut, heureFin) Then
+        ' Une tâche ne peut pas finir avant de commencer
+        If heureFin < heureDebut Then
+            MessageBox.Show("L'heure de fin ne peut pas précéder l'heure de début.")
+            ' On appelle la fonction nous permettant de vérifier les plages déjà enregistrées 
+        ElseIf VerifierConflitPlageHoraire(heureDebut, heureFin) Then
             MessageBox.Show("Votre tâche rentre dans une période de tâche déjà renseignée. Des tâches ne peuvent pas être enregistrées dans la même plage horaire.")
         Else
             Dim nouvelleTache As New Tache(titre, description, heureDebut, heureFin)

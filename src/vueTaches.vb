@@ -56,8 +56,14 @@ Public Class vueTaches
                     ' Récupère les données de la ligne cliquée
                     Dim titre As String = row.Cells("Titre").Value.ToString()
                     Dim description As String = row.Cells("Description").Value.ToString()
-                    Dim heureDebut As DateTime = DateTime.Parse(row.Cells("Heure de début").Value.ToString())
-                    Dim heureFin As DateTime = DateTime.Parse(row.Cells("Heure de fin").Value.ToString())
+                    Dim heureDebut As DateTime
+                    Dim heureFin As DateTime
+                    ' Une heure illisible ou une fin avant le début arrête l'enregistrement
+                    If Not DateTime.TryParse(row.Cells("Heure de début").Value.ToString(), heureDebut) OrElse
+                    Not DateTime.TryParse(row.Cells("Heure de fin").Value.ToString(), heureFin) OrElse heureFin < heureDebut Then
+                        MessageBox.Show("Les heures de la tâche """ & titre & """ ne sont pas valides : rien n'a été enregistré.")
+                        Return
+                    End If
                     Dim statut As String = row.Cells("Statut").Value.ToString()
                     ' Met à jour la tâche dans la liste
                     Dim tache As Tache = ajoutDeTache.taches(row.Index)

@@ -98,6 +98,9 @@ Public Class TachesTests
         CType(ajout.Controls("ctrl_heurDebut"), DateTimePicker).Value = Date.Today.AddHours(10)
         CType(ajout.Controls("ctrl_heurFin"), DateTimePicker).Value = Date.Today.AddHours(11)
         Repondre(DialogResult.OK, Sub() Cliquer(ajout, "btn_ajoutLaTache"))
+        ' Une fin avant le début est refusée elle aussi
+        CType(ajout.Controls("ctrl_heurDebut"), DateTimePicker).Value = Date.Today.AddHours(12)
+        Repondre(DialogResult.OK, Sub() Cliquer(ajout, "btn_ajoutLaTache"))
         ajout.Close()
 
         Assert.Single(ajoutDeTache.taches)
@@ -125,6 +128,12 @@ Public Class TachesTests
         Grille(vue).Rows(0).Cells("Titre").Value = "Un bis"
         Grille(vue).Rows(0).Cells("Heure de fin").Value = Date.Today.AddHours(12).ToString()
         Repondre(DialogResult.OK, Sub() CliquerCellule(vue, 0, 0))
+
+        ' Une heure illisible ou une fin avant le début n'est pas enregistrée
+        For Each heure In {"demain", Date.Today.AddHours(7).ToString()}
+            Grille(vue).Rows(0).Cells("Heure de fin").Value = heure
+            Repondre(DialogResult.OK, Sub() CliquerCellule(vue, 0, 0))
+        Next
         vue.Close()
 
         For Each liste In {ajoutDeTache.taches, LireFichier()}
